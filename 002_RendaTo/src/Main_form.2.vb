@@ -437,7 +437,7 @@ Partial Public Class Main_form
 
         Dim name As String
 
-        name = HIDComm1.MatchProduct
+        name = HIDComm1.get_MatchProduct()
         ' Only the first 12 characters of the product name are shown.
         name = Microsoft.VisualBasic.Left(name, 12)         'In Abh?ngigkeit des Boards CYNOTEC - Diagnose
         ToolStrip_lbl.Text = "Kontaktiert zu " + name       ' Board Name anzeigen
@@ -504,6 +504,28 @@ Partial Public Class Main_form
         Send_USB_Message(&H2)
         ' The reply is read straight after the request and left in Readbyte.
         Readbyte = HIDComm1.ReadFrom(63)
+    End Sub
+
+    'Oberfläche reduzieren: die Grundeinstellungen sind nur für den Superuser
+    Private Sub Oberflaeche_reduzieren()
+        Grundeinstellung_btn.Visible = False
+        Seriennummer_edit.Visible = False
+        Hardwareversion_edit.Visible = False
+        Tag_txt.Visible = False
+        Monat_txt.Visible = False
+        Jahr_txt.Visible = False
+        Datum_heute_chk.Visible = False
+        Betriebsstd_txt.Visible = False
+        Betriebsmin_txt.Visible = False
+        Betriebssek_txt.Visible = False
+        Betriebsstd_null_chk.Visible = False
+        Label15.Visible = False
+        Label16.Visible = False
+        Label19.Visible = False
+        Label20.Visible = False
+        Label25.Visible = False
+        Label26.Visible = False
+        Label29.Visible = False
     End Sub
 
 #End Region

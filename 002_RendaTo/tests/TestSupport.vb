@@ -1,0 +1,86 @@
+Imports System.Reflection
+Imports RendaTo
+
+''' <summary>Starts the program as its start does and drives it as a user would.</summary>
+Friend Module TestSupport
+
+    Public ReadOnly Property Forms As Global.RendaTo.My.MyProject.MyForms
+        Get
+            Return Global.RendaTo.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Runs the start's OnCreateMainForm and shows the main form.</summary>
+    Public Function StartProgram() As Main_form
+        Dim app = Global.RendaTo.My.MyProject.Application
+        app.GetType().GetMethod("OnCreateMainForm", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(app, Nothing)
+        Forms.Main_form.Show()
+        Pump(100)
+        Return Forms.Main_form
+    End Function
+
+    Public Sub Pump(ByVal milliseconds As Integer)
+        Dim until = DateTime.Now.AddMilliseconds(milliseconds)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        Loop While DateTime.Now < until
+    End Sub
+
+    ''' <summary>A fresh copy of the sample device, plugged in.</summary>
+    Public Function PlugInDevice() As String
+        Dim folder = Path.Combine(Path.GetTempPath(), "device-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        For Each file In Directory.GetFiles(Path.Combine(Application.StartupPath, "device"))
+            IO.File.Copy(file, Path.Combine(folder, Path.GetFileName(file)))
+        Next
+        Environment.SetEnvironmentVariable("RENDATO_DEVICE", folder)
+        Return folder
+    End Function
+
+    ''' <summary>Starts the program with the device plugged in and connects.</summary>
+    Public Function StartConnected(ByRef device As String) As Main_form
+        device = PlugInDevice()
+        Dim form = StartProgram()
+        form.USB_connect_btn.PerformClick()
+        Pump(400)
+        Return form
+    End Function
+
+    ''' <summary>The reports the device got, as hex lines, that begin with the given bytes.</summary>
+    Public Function Sent(ByVal device As String, ByVal prefix As String) As List(Of String)
+        Dim log = Path.Combine(device, "received.log")
+        If Not IO.File.Exists(log) Then Return New List(Of String)
+        Return IO.File.ReadAllLines(log).Where(Function(l) l.StartsWith(prefix)).ToList()
+    End Function
+
+    Public Function ReportByte(ByVal report As String, ByVal index As Integer) As Integer
+        Return Convert.ToInt32(report.Substring(index * 2, 2), 16)
+    End Function
+
+    ''' <summary>Overwrites one byte of a report file of the device.</summary>
+    Public Sub SetDeviceByte(ByVal device As String, ByVal file As String, ByVal index As Integer, ByVal value As Byte)
+        Dim parts = IO.File.ReadAllText(Path.Combine(device, file)).Split({" "c, vbLf(0)}, StringSplitOptions.RemoveEmptyEntries)
+        parts(index) = value.ToString("X2")
+        IO.File.WriteAllText(Path.Combine(device, file), String.Join(" ", parts))
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next modal window that opens (a message box, a dialog) by calling the given
+    ''' action on it, or, when there is none, by closing it with the given result.
+    ''' </summary>
+    Public Sub AnswerNextDialog(ByVal result As DialogResult, Optional ByVal action As Action(Of Form) = Nothing)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each open As Form In Application.OpenForms
+                                       If open.Modal Then
+                                           timer.Stop()
+                                           If action IsNot Nothing Then action(open) Else open.DialogResult = result
+                                           Exit Sub
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+    End Sub
+
+End Module

@@ -48,13 +48,13 @@ Partial Public Class Main_form
             ZW_Drehzahl_gauge.Value = 0
             ZW_Hubhoehe_btn.Enabled = False
             Dim i As Integer
-            ' Resets the five LEDs of the first group and the four LEDs of the second group, then
+            ' Resets the five LEDs of the first group and every LED of the second group, then
             ' pushes both arrays to the displays.
             For i = 0 To 4
                 LED_Betriebsmeld_1_array(i) = 0
             Next
 
-            For i = 0 To 3
+            For i = 0 To UBound(LED_Betriebsmeld_2_array)
                 LED_Betriebsmeld_2_array(i) = 0
             Next
 
@@ -486,7 +486,7 @@ Partial Public Class Main_form
         Next
         Benutzereinstellungen_btn.Enabled = False
 
-        For i = 0 To 3
+        For i = 0 To UBound(LED_Betriebsmeld_2_array)
             LED_Betriebsmeld_2_array(i) = 0
         Next
 

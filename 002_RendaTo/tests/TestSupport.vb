@@ -66,21 +66,41 @@ Friend Module TestSupport
     End Sub
 
     ''' <summary>
-    ''' Answers the next modal window that opens (a message box, a dialog) by calling the given
-    ''' action on it, or, when there is none, by closing it with the given result.
+    ''' Answers the next modal window that opens (a message box, a dialog) with the given action,
+    ''' or, without one, by closing it with the given result. The list gets the window's title.
     ''' </summary>
-    Public Sub AnswerNextDialog(ByVal result As DialogResult, Optional ByVal action As Action(Of Form) = Nothing)
+    Public Function AnswerNextDialog(ByVal result As DialogResult, Optional ByVal action As Action(Of Form) = Nothing) As List(Of String)
+        Dim answered As New List(Of String)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    For Each open As Form In Application.OpenForms
                                        If open.Modal Then
                                            timer.Stop()
+                                           answered.Add(open.Text)
                                            If action IsNot Nothing Then action(open) Else open.DialogResult = result
                                            Exit Sub
                                        End If
                                    Next
                                End Sub
         timer.Start()
+        Return answered
+    End Function
+
+    ''' <summary>A click of the user on a check box or radio button.</summary>
+    Public Sub ClickOn(ByVal control As Control)
+        control.GetType().GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
+        Pump(50)
+    End Sub
+
+    ''' <summary>Runs the test body as superuser: User.dat beside the program says so.</summary>
+    Public Sub AsSuperuser(ByVal body As Action)
+        Dim userFile = Path.Combine(Application.StartupPath, "User.dat")
+        IO.File.WriteAllText(userFile, "Superuser")
+        Try
+            body()
+        Finally
+            IO.File.Delete(userFile)
+        End Try
     End Sub
 
 End Module

@@ -420,10 +420,6 @@ Namespace Global.NationalInstruments.UI.WindowsForms
 
         Public ReadOnly Property ItemTemplate As New Led
 
-        Public Function GetValues() As Boolean()
-            Return CType(_values.Clone(), Boolean())
-        End Function
-
         Public Sub SetValues(ByVal values As Boolean())
             _values = CType(values.Clone(), Boolean())
             Invalidate()

@@ -103,4 +103,9 @@ Friend Module TestSupport
         End Try
     End Sub
 
+    ''' <summary>A private field of the form, such as the LED arrays.</summary>
+    Public Function FieldOf(ByVal form As Object, ByVal name As String) As Object
+        Return form.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form)
+    End Function
+
 End Module

@@ -12,6 +12,7 @@ namespace VBHIDComm {
     using System.Linq;
     using System.Runtime.InteropServices;
     using System.Text.RegularExpressions;
+    using System.Threading;
 
     [Guid("a63339e5-3543-412e-88cf-ddfc35b36dc9")]
     [ClassInterface(ClassInterfaceType.None)]
@@ -70,12 +71,17 @@ namespace VBHIDComm {
             Disconnect();
         }
 
-        /// <summary>A device whose folder has gone is unplugged: Disconnected is raised once.</summary>
+        /// <summary>
+        /// A device whose folder has gone is unplugged: Disconnected is raised once, as the
+        /// device notification that it is, after the call at hand.
+        /// </summary>
         private bool Present() {
             if (folder == null) return false;
             if (Directory.Exists(folder)) return true;
             folder = null;
-            if (sink != null) sink.Disconnected(0);
+            SynchronizationContext context = SynchronizationContext.Current;
+            if (context != null) context.Post(state => { if (sink != null) sink.Disconnected(0); }, null);
+            else if (sink != null) sink.Disconnected(0);
             return false;
         }
 
@@ -93,7 +99,8 @@ namespace VBHIDComm {
 
         public Array ReadFrom(ref int size) {
             byte[] report = new byte[size];
-            if (Present() && newest != null) Array.Copy(newest, report, Math.Min(size, newest.Length));
+            Present();
+            if (newest != null) Array.Copy(newest, report, Math.Min(size, newest.Length));
             return report;
         }
 

@@ -631,5 +631,63 @@ Partial Public Class Main_form
         Manuelle_steuerung()
     End Sub
 
+    Private Sub Last_4_switch_StateChanged(ByVal sender As Object, ByVal e As NationalInstruments.UI.ActionEventArgs) Handles Last_4_switch.StateChanged
+        If Last_4_switch.Value = True Then
+            Last4_out = 1
+        Else
+            Last4_out = 0
+        End If
+        Manuelle_steuerung()
+    End Sub
+
+    Private Sub Hupe_switch_StateChanged(ByVal sender As Object, ByVal e As NationalInstruments.UI.ActionEventArgs) Handles Hupe_switch.StateChanged
+        If Hupe_switch.Value = True Then
+            Hupe_out = 1
+        Else
+            Hupe_out = 0
+        End If
+        Manuelle_steuerung()
+    End Sub
+
+    Private Sub LED1_switch_StateChanged(ByVal sender As Object, ByVal e As NationalInstruments.UI.ActionEventArgs) Handles LED1_switch.StateChanged
+        If LED1_switch.Value = True Then
+            LED1_out = 1
+        Else
+            LED1_out = 0
+        End If
+        Manuelle_steuerung()
+    End Sub
+
+    Private Sub LED2_switch_StateChanged(ByVal sender As Object, ByVal e As NationalInstruments.UI.ActionEventArgs) Handles LED2_switch.StateChanged
+        If LED2_switch.Value = True Then
+            LED2_out = 1
+        Else
+            LED2_out = 0
+        End If
+        Manuelle_steuerung()
+    End Sub
+
+    ''' <summary>
+    ''' Switches the two slides between the PTO heights and the hitch limits. The button's text
+    ''' names the mode the next click leads to.
+    ''' </summary>
+    Private Sub ZW_Hubhoehe_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZW_Hubhoehe_btn.Click
+        On Error Resume Next
+        If slide_select_ZW = True Then
+            ZW_Hubhoehe_btn.Text = "Zapfwelle"
+            Einschalthoehe_slide.Caption = "Kraftheber Tiefenbegrenzung"
+            Ausschalthoehe_slide.Caption = "Kraftheber Höhenbegrenzung"
+            slide_select_ZW = False
+            Einschalthoehe_slide.Value = hoehe_Kraftheber_unten
+            Ausschalthoehe_slide.Value = hoehe_Kraftheber_oben
+        Else
+            ZW_Hubhoehe_btn.Text = "Kraftheber"
+            Einschalthoehe_slide.Caption = "Zapfwellen Einschalthöhe"
+            Ausschalthoehe_slide.Caption = "Zapfwellen Ausschalthöhe"
+            slide_select_ZW = True
+            Einschalthoehe_slide.Value = Einschalthoehe 'Höhenarray einlesen
+            Ausschalthoehe_slide.Value = Ausschalthoehe
+        End If
+    End Sub
 
 End Class

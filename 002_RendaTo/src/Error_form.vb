@@ -419,6 +419,7 @@ fehler:
             .Subject = "CYNOTEC_Error_" & Format(Main_form.Seriennummer, "00000") & "_table"
             .To = "service@vendor.example"
             .cc = "info@dealer.example"
+            .HTMLBody = HTML_string
             .Attachments.Add(Uploadpfad)
             ' The mail is sent without being shown to the user.
             .send

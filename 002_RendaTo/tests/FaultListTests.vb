@@ -14,6 +14,7 @@ Public Class FaultListTests
         Assert.Contains(">Spannung Winkelgeber oben</font>", page)
         Assert.DoesNotContain(">024</font>", page)
         Assert.DoesNotContain("023-", page)
+        Assert.DoesNotContain("Anzahl 2", page)
     End Sub
 
     <Fact>

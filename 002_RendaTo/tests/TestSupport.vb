@@ -1,3 +1,4 @@
+Imports System.Diagnostics
 Imports System.Reflection
 Imports RendaTo
 
@@ -66,18 +67,19 @@ Friend Module TestSupport
     End Sub
 
     ''' <summary>
-    ''' Answers the next modal window that opens (a message box, a dialog) with the given action,
-    ''' or, without one, by closing it with the given result. The list gets the window's title.
+    ''' Answers the modal windows that open next (message boxes, dialogs), one answer each, in
+    ''' order. The list gets each answered window's title.
     ''' </summary>
-    Public Function AnswerNextDialog(ByVal result As DialogResult, Optional ByVal action As Action(Of Form) = Nothing) As List(Of String)
+    Public Function AnswerDialogs(ByVal ParamArray answers As Action(Of Form)()) As List(Of String)
         Dim answered As New List(Of String)
+        Dim handled As New HashSet(Of Form)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   For Each open As Form In Application.OpenForms
-                                       If open.Modal Then
-                                           timer.Stop()
+                                   For Each open In Application.OpenForms.Cast(Of Form)().ToList()
+                                       If open.Modal AndAlso open.Visible AndAlso handled.Add(open) Then
                                            answered.Add(open.Text)
-                                           If action IsNot Nothing Then action(open) Else open.DialogResult = result
+                                           answers(answered.Count - 1)(open)
+                                           If answered.Count = answers.Length Then timer.Stop()
                                            Exit Sub
                                        End If
                                    Next
@@ -85,6 +87,22 @@ Friend Module TestSupport
         timer.Start()
         Return answered
     End Function
+
+    ''' <summary>Closes the next modal window with the given result.</summary>
+    Public Function AnswerNextDialog(ByVal result As DialogResult) As List(Of String)
+        Return AnswerDialogs(Sub(dialog) dialog.DialogResult = result)
+    End Function
+
+    ''' <summary>Clicks the button with the given text in a window, as the user does.</summary>
+    Public Sub ClickButton(ByVal window As Control, ByVal text As String)
+        For Each child As Control In window.Controls
+            If TypeOf child Is Button AndAlso child.Text = text Then
+                CType(child, Button).PerformClick()
+                Exit Sub
+            End If
+            ClickButton(child, text)
+        Next
+    End Sub
 
     ''' <summary>A click of the user on a check box or radio button.</summary>
     Public Sub ClickOn(ByVal control As Control)
@@ -106,6 +124,22 @@ Friend Module TestSupport
     ''' <summary>A private field of the form, such as the LED arrays.</summary>
     Public Function FieldOf(ByVal form As Object, ByVal name As String) As Object
         Return form.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form)
+    End Function
+
+    ''' <summary>Debian's pyftpdlib as the upload server that the program's FTP address names.</summary>
+    Public Function StartFtpServer(ByVal root As String) As Process
+        Directory.CreateDirectory(Path.Combine(root, "CYNOTEC_Upload"))
+        Dim server = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p 21 -w -u FTP_USER -P FTP_PASSWORD -d """ & root & """") With {.UseShellExecute = False})
+        For attempt = 1 To 100
+            Try
+                Using client As New Net.Sockets.TcpClient("127.0.0.1", 21)
+                    Return server
+                End Using
+            Catch ex As Net.Sockets.SocketException
+                Threading.Thread.Sleep(100)
+            End Try
+        Next
+        Return server
     End Function
 
 End Module

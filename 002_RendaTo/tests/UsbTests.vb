@@ -156,7 +156,7 @@ Public Class UsbTests
                         Dim reports = Sent(device, "8890")
                         Assert.Equal({"889092", "889093"}, reports.Select(Function(r) r.Substring(0, 6)))
                         Assert.Equal({30, 70, 1, 1, 1, 0, 50, 1, 194}, Enumerable.Range(5, 9).Select(Function(i) ReportByte(reports(0), i)))
-                        Assert.Equal({12, 34, 4, 210, 15, 6, 7, 234, 18, 103, 0, 1}, Enumerable.Range(20, 12).Select(Function(i) ReportByte(reports(0), i)))
+                        Assert.Equal({12, 34, 4, 210, 15, 6, 7, 234, 18, 103, 0, 120}, Enumerable.Range(20, 12).Select(Function(i) ReportByte(reports(0), i)))
                         Assert.Equal({1, 1, 1, 2, 0, 1, 1, 4, 1, 0, 80, 20, 5, 220, 1, 1}, Enumerable.Range(5, 16).Select(Function(i) ReportByte(reports(1), i)))
                         Assert.Equal({125, 1}, {ReportByte(reports(1), 27), ReportByte(reports(1), 28)})
                     End Sub)

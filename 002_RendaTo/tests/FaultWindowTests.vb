@@ -20,6 +20,15 @@ Public Class FaultWindowTests
         CType(dialog, Benutzerdaten_frm).OK_btn.PerformClick()
     End Sub
 
+    Private Sub WithUploadServer(ByVal body As Action)
+        Dim server = StartFtpServer(Path.Combine(temp, "ftp"))
+        Try
+            body()
+        Finally
+            server.Kill()
+        End Try
+    End Sub
+
     Private Function Uploads() As String()
         Return Directory.GetFiles(Path.Combine(temp, "ftp", "CYNOTEC_Upload"), "CYNOTEC04711_*.txt")
     End Function
@@ -86,60 +95,51 @@ Public Class FaultWindowTests
 
     <Fact>
     Public Sub Email_sends_the_report_through_Outlook_and_uploads_it()
-        Dim server = StartFtpServer(Path.Combine(temp, "ftp"))
-        Try
-            Dim window = OpenFaultWindow()
-            Dim answered = AnswerDialogs(AddressOf ContactOk, Sub(dialog) dialog.DialogResult = DialogResult.OK)
-            window.EmailToolStripMenuItem.PerformClick()
-            Pump(200)
-            Assert.Single(answered)
-            Dim mail = Directory.GetDirectories(Path.Combine(temp, "outbox")).Single()
-            Dim message = IO.File.ReadAllText(Path.Combine(mail, "message.eml"))
-            Assert.Contains("To: service@vendor.example", message)
-            Assert.Contains("Subject: CYNOTEC_Error_04711_table", message)
-            Assert.Contains("Seriennummer: 04711", message)
-            Assert.Contains("<td><font face=""Arial, Helvetica"">Schalter ZW kurzschluss</font></td>", message)
-            Assert.Contains("Werkstatt Süd", IO.File.ReadAllText(Path.Combine(mail, "CYNOTEC_Error_04711.txt")))
-            Assert.Single(Uploads())
-            Assert.False(IO.File.Exists(Application.StartupPath & "\CYNOTEC_Error_04711.txt"))
-        Finally
-            server.Kill()
-        End Try
+        WithUploadServer(Sub()
+                             Dim window = OpenFaultWindow()
+                             Dim answered = AnswerDialogs(AddressOf ContactOk, Sub(dialog) dialog.DialogResult = DialogResult.OK)
+                             window.EmailToolStripMenuItem.PerformClick()
+                             Pump(200)
+                             Assert.Single(answered)
+                             Dim mail = Directory.GetDirectories(Path.Combine(temp, "outbox")).Single()
+                             Dim message = IO.File.ReadAllText(Path.Combine(mail, "message.eml"))
+                             Assert.Contains("To: service@vendor.example", message)
+                             Assert.Contains("Subject: CYNOTEC_Error_04711_table", message)
+                             Assert.Contains("Seriennummer: 04711", message)
+                             Assert.Contains("<td><font face=""Arial, Helvetica"">Schalter ZW kurzschluss</font></td>", message)
+                             Assert.Contains("Werkstatt Süd", IO.File.ReadAllText(Path.Combine(mail, "CYNOTEC_Error_04711.txt")))
+                             Assert.Single(Uploads())
+                             Assert.False(IO.File.Exists(Application.StartupPath & "\CYNOTEC_Error_04711.txt"))
+                         End Sub)
     End Sub
 
     <Fact>
     Public Sub Web_uploads_the_report_with_the_system_data()
-        Dim server = StartFtpServer(Path.Combine(temp, "ftp"))
-        Try
-            Dim window = OpenFaultWindow()
-            Dim answered = AnswerDialogs(AddressOf ContactOk, Sub(dialog) dialog.DialogResult = DialogResult.OK)
-            window.WebToolStripMenuItem.PerformClick()
-            Pump(200)
-            Assert.Single(answered)
-            Dim lines = IO.File.ReadAllLines(Uploads().Single())
-            Assert.Contains("Werkstatt Süd", lines)
-            Assert.Contains("Prozessor: 2,4 GHz", lines)
-            Assert.Contains("002 ; Schalter ZW kurzschluss ; 1 ; 3", lines)
-            Assert.False(IO.File.Exists(Application.StartupPath & "\CYNOTEC04711.txt"))
-        Finally
-            server.Kill()
-        End Try
+        WithUploadServer(Sub()
+                             Dim window = OpenFaultWindow()
+                             Dim answered = AnswerDialogs(AddressOf ContactOk, Sub(dialog) dialog.DialogResult = DialogResult.OK)
+                             window.WebToolStripMenuItem.PerformClick()
+                             Pump(200)
+                             Assert.Single(answered)
+                             Dim lines = IO.File.ReadAllLines(Uploads().Single())
+                             Assert.Contains("Werkstatt Süd", lines)
+                             Assert.Contains("Prozessor: 2,4 GHz", lines)
+                             Assert.Contains("002 ; Schalter ZW kurzschluss ; 1 ; 3", lines)
+                             Assert.False(IO.File.Exists(Application.StartupPath & "\CYNOTEC04711.txt"))
+                         End Sub)
     End Sub
 
     <Fact>
     Public Sub Email_and_web_ask_for_the_contact_data_once()
-        Dim server = StartFtpServer(Path.Combine(temp, "ftp"))
-        Try
-            Dim window = OpenFaultWindow()
-            Dim answered = AnswerDialogs(AddressOf ContactOk, Sub(dialog) dialog.DialogResult = DialogResult.OK)
-            window.EmailWebToolStripMenuItem.PerformClick()
-            Pump(300)
-            Assert.Single(answered)
-            Assert.Single(Directory.GetDirectories(Path.Combine(temp, "outbox")))
-            Assert.Contains(Uploads(), Function(upload) IO.File.ReadAllText(upload).Contains("Prozessor: 2,4 GHz"))
-        Finally
-            server.Kill()
-        End Try
+        WithUploadServer(Sub()
+                             Dim window = OpenFaultWindow()
+                             Dim answered = AnswerDialogs(AddressOf ContactOk, Sub(dialog) dialog.DialogResult = DialogResult.OK)
+                             window.EmailWebToolStripMenuItem.PerformClick()
+                             Pump(300)
+                             Assert.Single(answered)
+                             Assert.Single(Directory.GetDirectories(Path.Combine(temp, "outbox")))
+                             Assert.Contains(Uploads(), Function(upload) IO.File.ReadAllText(upload).Contains("Prozessor: 2,4 GHz"))
+                         End Sub)
     End Sub
 
     <Fact>

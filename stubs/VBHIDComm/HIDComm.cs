@@ -92,9 +92,10 @@ namespace VBHIDComm {
             }
             byte[] report = new byte[size];
             Array.Copy(buffer, report, Math.Min(size, buffer.Length));
-            File.AppendAllText(Path.Combine(folder, "received.log"), Hex(report) + Environment.NewLine);
+            string request = Hex(report);
+            File.AppendAllText(Path.Combine(folder, "received.log"), request + Environment.NewLine);
             if (pending != null) newest = pending;
-            pending = Answer(Hex(report));
+            pending = Answer(request);
         }
 
         public Array ReadFrom(ref int size) {

@@ -249,8 +249,8 @@ Partial Public Class Main_form
 
         If Readbyte(0) = 3 Then 'Fehler 19-23
             For i = 1 To 3 'Byte's auslesen der zugehörigen Fehlermeldung (down=1;up=2,after=3)
-                For j = 1 To 4
-                    ' j from 1 to 4 fills entries 19 to 22 from bytes 5 to 16.
+                For j = 1 To 5
+                    ' j from 1 to 5 fills entries 19 to 23 from bytes 5 to 19.
                     Fehlerspeicher(j + 18, i) = Readbyte(j * 3 + 1 + i)
                 Next
             Next

@@ -176,9 +176,11 @@ Public Class UsbTests
         Assert.Equal({CByte(1), CByte(7), CByte(3)}, {form.Fehlerspeicher(22, 1), form.Fehlerspeicher(22, 2), form.Fehlerspeicher(22, 3)})
         SetDeviceByte(device, "454C01", 9, 4)
         SetDeviceByte(device, "454C02", 15, 8)
+        SetDeviceByte(device, "454C02", 18, 6)
         Pump(1200)
         Assert.Equal(CByte(4), form.Fehlerspeicher(2, 2))
         Assert.Equal(CByte(8), form.Fehlerspeicher(22, 2))
+        Assert.Equal(CByte(6), form.Fehlerspeicher(23, 2))
     End Sub
 
     <Fact>

@@ -47,9 +47,9 @@ Public Class Error_form
         Benutzerdaten_frm.ShowDialog()
 
         SaveFile.Filter = "Data files (*.csv)|*.csv|Text files (*.txt)|*.txt"
-        SaveFile.ShowDialog()
+        If SaveFile.ShowDialog() <> DialogResult.OK Then Exit Sub
 
-        ' Only an empty FileName skips writing.
+        ' A cancelled dialog or an empty FileName skips writing.
         If SaveFile.FileName = "" Then
         Else
             Dim dateiname As String = SaveFile.FileName
@@ -135,8 +135,13 @@ fehler:
         ' print page.
         Drucken_bwr.Navigate(New System.Uri(homepage))
 
-        Drucken_bwr.ShowPrintDialog()
+    End Sub
 
+    ''' <summary>
+    ''' The print dialog opens once the print page has loaded.
+    ''' </summary>
+    Private Sub Drucken_bwr_DocumentCompleted(ByVal sender As Object, ByVal e As WebBrowserDocumentCompletedEventArgs) Handles Drucken_bwr.DocumentCompleted
+        Drucken_bwr.ShowPrintDialog()
     End Sub
 
     Private Sub EmailToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles EmailToolStripMenuItem.Click

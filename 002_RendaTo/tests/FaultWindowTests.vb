@@ -78,15 +78,21 @@ Public Class FaultWindowTests
         Assert.Equal(2, answered.Count)
         Assert.Equal("", window.SaveFile.FileName)
         Assert.Equal(before, Directory.GetFiles(Application.StartupPath).Length)
+        Dim saved = Path.Combine(temp, "fehler.csv")
+        IO.File.WriteAllText(saved, "vorher")
+        window.SaveFile.FileName = saved
+        AnswerDialogs(AddressOf ContactOk, Sub(dialog) ClickButton(dialog, "Cancel"))
+        window.SpeichernToolStripMenuItem.PerformClick()
+        Assert.Equal("vorher", IO.File.ReadAllText(saved))
     End Sub
 
     <Fact>
     Public Sub Print_writes_the_print_page_for_the_print_browser()
         Dim window = OpenFaultWindow()
         AnswerDialogs(AddressOf ContactOk)
-        ' Mono's WebBrowser has no engine and so no print dialog.
+        ' The print dialog waits for the page, which Mono's WebBrowser, having no engine, never loads.
         Dim failure = Record.Exception(Sub() window.DruckenToolStripMenuItem.PerformClick())
-        Assert.True(failure Is Nothing OrElse TypeOf failure Is NotImplementedException, failure?.ToString())
+        Assert.Null(failure)
         Dim page = IO.File.ReadAllText(Application.StartupPath & "\Fehler_Bericht_druckversion.htm")
         Assert.Contains("Werkstatt Süd", page)
         Assert.Contains("Seriennummer: 04711", page)

@@ -317,10 +317,11 @@ fehler:
         now_time = Date.Now
         Dim timestring As String
         timestring = now_time.ToString
-        ' Replacing ':' and ' ' lets the culture-dependent timestamp sit in a remote file name.
-        ' For example, 13:05:09 becomes 13.05.09, and the space before it becomes '_'. Other
-        ' separators a culture may use are kept as they are.
+        ' Replacing ':', '/' and ' ' lets the culture-dependent timestamp sit in a remote file
+        ' name. For example, 13:05:09 becomes 13.05.09, 12/15/2026 becomes 12.15.2026, and the
+        ' space between them becomes '_'.
         timestring = Replace(timestring, ":", ".")
+        timestring = Replace(timestring, "/", ".")
         timestring = Replace(timestring, " ", "_")
 
         If My.Computer.Network.IsAvailable Then
@@ -416,6 +417,7 @@ fehler:
         Dim timestring As String
         timestring = now_time.ToString
         timestring = Replace(timestring, ":", ".")
+        timestring = Replace(timestring, "/", ".")
         timestring = Replace(timestring, " ", "_")
 
         Html.Fehler_Html_String()

@@ -131,6 +131,7 @@ Partial Public Class Main_form
             Dim reader As New StreamReader(Application.StartupPath & "/User.dat")
             ' Lesen der gesamten Datei in einer Zeichenfolge
             sChar = reader.ReadToEnd()
+            reader.Close()
             ' set Superuser mode    
             If sChar = "Superuser" Then
                 Superuser = True

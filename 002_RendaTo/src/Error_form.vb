@@ -328,7 +328,7 @@ fehler:
             ' The format "00000_" keeps the underscore as a literal, so serial 42 gives
             ' "CYNOTEC00042_" followed by the timestamp. If no network is available, the upload is
             ' skipped without a message and the local file is still deleted.
-            My.Computer.Network.UploadFile(Uploadpfad, "ftp://upload.example/CYNOTEC_Upload/CYNOTEC" & Format(Main_form.Seriennummer, "00000_") & timestring & ".txt", "FTP_USER", "FTP_PASSWORD")
+            My.Computer.Network.UploadFile(Uploadpfad, "ftp://upload.example/CYNOTEC_Upload/CYNOTEC" & Format(Main_form.Seriennummer, "00000_") & timestring & ".txt", My.Settings.Upload_Benutzer, My.Settings.Upload_Passwort)
         End If
 
         'file löschen
@@ -434,7 +434,7 @@ fehler:
 
 
         If My.Computer.Network.IsAvailable Then
-            My.Computer.Network.UploadFile(Uploadpfad, "ftp://upload.example/CYNOTEC_Upload/CYNOTEC" & Format(Main_form.Seriennummer, "00000_") & timestring & ".txt", "FTP_USER", "FTP_PASSWORD")
+            My.Computer.Network.UploadFile(Uploadpfad, "ftp://upload.example/CYNOTEC_Upload/CYNOTEC" & Format(Main_form.Seriennummer, "00000_") & timestring & ".txt", My.Settings.Upload_Benutzer, My.Settings.Upload_Passwort)
         End If
 
         'file löschen

@@ -15,7 +15,7 @@ Public Class Instructions_frm
     End Sub
 
     Public installed_version As Boolean = True
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Instructions_frm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         Dim path As String = Application.StartupPath
         If System.IO.File.Exists(path & "\HTML\main.htm") = True Then
@@ -87,10 +87,10 @@ Public Class Instructions_frm
             'Hier werden die Anleitungen geladen
 
             If e.Node.Parent Is Nothing Then Exit Sub
-            Dim temp As String = e.Node.Parent.Text
+            Dim Kategorie As String = e.Node.Parent.Text
             ' Branches are chosen by the parent's text, so the captions in Load must match these
             ' strings exactly. The file is chosen by the node's index.
-            If temp = "Stromlaufpläne" Then
+            If Kategorie = "Stromlaufpläne" Then
                 Select Case e.Node.Index
                     Case 0
                         WebBrowser1.Navigate(path & "\html\S001.htm")
@@ -99,25 +99,25 @@ Public Class Instructions_frm
                     Case 2
                         WebBrowser1.Navigate(path & "\html\S003.htm")
                 End Select
-            ElseIf temp = "Anleitungen" Then
+            ElseIf Kategorie = "Anleitungen" Then
                 Select Case e.Node.Index
                     Case 0
                         WebBrowser1.Navigate(path & "\docx\A001.pdf")
                     Case 1
                         WebBrowser1.Navigate(path & "\docx\A002.pdf")
                 End Select
-            ElseIf temp = "Fehler" Then
-                Dim y As Integer = e.Node.Index
+            ElseIf Kategorie = "Fehler" Then
+                Dim Fehler_index As Integer = e.Node.Index
                 ' Format pads to three digits, so index 0 becomes "E001" and index 22 becomes
                 ' "E023".
-                If y >= 0 AndAlso y <= 22 Then WebBrowser1.Navigate(path & "\html\E" & Format(e.Node.Index + 1, "000") & ".htm") Else Exit Sub
+                If Fehler_index >= 0 AndAlso Fehler_index <= 22 Then WebBrowser1.Navigate(path & "\html\E" & Format(e.Node.Index + 1, "000") & ".htm") Else Exit Sub
             End If
 
         End If
 
     End Sub
 
-    Private Sub WebBrowser1_Navigated1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserNavigatedEventArgs) Handles WebBrowser1.Navigated
+    Private Sub WebBrowser1_Navigated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserNavigatedEventArgs) Handles WebBrowser1.Navigated
 
         ' Any navigation, including the first page, enables Back. The click handler checks
         ' CanGoBack before going back.

@@ -12,14 +12,14 @@ Public Class Kalibrieren_form
     ''' The calibration steps write straight into Main_form, so any close without OK, including the
     ''' window's close box, restores the offsets saved at Load.
     ''' </summary>
-    Private Sub Kalibrieren_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Kalibrieren_form_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Uebernehmen = False Then ' Diese Parameter nur bei Abrechnung
             Main_form.offset_oben_edit.Value = Offset_oben
             Main_form.offset_unten_edit.Value = Offset_unten
         End If
     End Sub
 
-    Private Sub Kalibrieren_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Kalibrieren_form_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Kalibrieranweisung_txt.Text = "Bitte fahren Sie den Kraftheber mit angeschraubtem Winkelsensor komplett nach unten und bestätigen Sie dies!"
         Bestaetigung_btn.Text = "Kraftheber ist unten..."
         Uebernehmen = False

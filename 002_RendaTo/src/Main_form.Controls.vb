@@ -347,7 +347,7 @@ Partial Public Class Main_form
     ''' This handles Click and not CheckedChanged. Setting Checked from the device data does not
     ''' show the warning; only a user click does.
     ''' </summary>
-    Private Sub Taster_links_chk_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Taster_links_chk.Click
+    Private Sub Taster_links_chk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Taster_links_chk.Click
         Dim buttonPressed As Integer
         If Taster_links_chk.Checked = True Then
             Taster1_vorhanden = 1
@@ -372,7 +372,7 @@ Partial Public Class Main_form
         End If
     End Sub
 
-    Private Sub Taster_rechts_chk_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Taster_rechts_chk.Click
+    Private Sub Taster_rechts_chk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Taster_rechts_chk.Click
         Dim buttonPressed As Integer
         If Taster_rechts_chk.Checked = True Then
             Taster2_vorhanden = 1
@@ -486,7 +486,7 @@ Partial Public Class Main_form
     End Sub
 
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Error_tracking_btn.Click
+    Private Sub Error_tracking_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Error_tracking_btn.Click
         Instructions_frm.Show()
     End Sub
 

@@ -72,7 +72,7 @@ Partial Public Class Main_form
     End Sub
 
     'Benutzereinstellungen  button
-    Private Sub Benutzereinstellung_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Benutzereinstellungen_btn.Click
+    Private Sub Benutzereinstellungen_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Benutzereinstellungen_btn.Click
 
         Benutzereinstellungen_veraendert(1)
 
@@ -84,14 +84,14 @@ Partial Public Class Main_form
         Kalibrieren_form.Show()
 
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Fehlerspeicher_btn.Click
+    Private Sub Fehlerspeicher_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Fehlerspeicher_btn.Click
         Error_form.Show()
         Error_Timer.Enabled = True
     End Sub
 #End Region
 
 #Region "Programm schließen"
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Main_form_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Timers are stopped before disconnecting so no tick fires against a closed connection;
         ' End then ends the process at once.
         USB_Timer.Enabled = 0
@@ -112,7 +112,7 @@ Partial Public Class Main_form
 
 #Region "Form Load"
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Main_form_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ToolStrip_lbl.Text = "Elektronik nicht kontaktiert"
         Seriennummer_edit.Value = 100
@@ -127,13 +127,13 @@ Partial Public Class Main_form
         ' Superuser only when User.dat holds exactly the text "Superuser", with no trailing line
         ' break; a missing or unreadable file leaves normal mode.
         Try                                                           'ist eine User datei vorhanden Superuser festlegen
-            Dim sChar As String
+            Dim Inhalt As String
             Dim reader As New StreamReader(Application.StartupPath & "/User.dat")
             ' Lesen der gesamten Datei in einer Zeichenfolge
-            sChar = reader.ReadToEnd()
+            Inhalt = reader.ReadToEnd()
             reader.Close()
             ' set Superuser mode    
-            If sChar = "Superuser" Then
+            If Inhalt = "Superuser" Then
                 Superuser = True
             End If
         Catch

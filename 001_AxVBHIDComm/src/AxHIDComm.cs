@@ -25,38 +25,31 @@ namespace AxVBHIDComm {
         /// the source.
         /// </summary>
         public virtual void ConnectSuccess(int status) {
-            __HIDComm_ConnectSuccessEvent e = new __HIDComm_ConnectSuccessEvent(status);
-            this.parent.RaiseOnConnectSuccess(parent, e);
+            this.parent.RaiseOnConnectSuccess(parent, new __HIDComm_ConnectSuccessEvent(status));
         }
         
         public virtual void ConnectFailure(int status) {
-            __HIDComm_ConnectFailureEvent e = new __HIDComm_ConnectFailureEvent(status);
-            this.parent.RaiseOnConnectFailure(parent, e);
+            this.parent.RaiseOnConnectFailure(parent, new __HIDComm_ConnectFailureEvent(status));
         }
         
         public virtual void ReadSuccess(int status, int bytesRead) {
-            __HIDComm_ReadSuccessEvent e = new __HIDComm_ReadSuccessEvent(status, bytesRead);
-            this.parent.RaiseOnReadSuccess(parent, e);
+            this.parent.RaiseOnReadSuccess(parent, new __HIDComm_ReadSuccessEvent(status, bytesRead));
         }
         
         public virtual void ReadFailure(int status, int bytesRead) {
-            __HIDComm_ReadFailureEvent e = new __HIDComm_ReadFailureEvent(status, bytesRead);
-            this.parent.RaiseOnReadFailure(parent, e);
+            this.parent.RaiseOnReadFailure(parent, new __HIDComm_ReadFailureEvent(status, bytesRead));
         }
         
         public virtual void WriteSuccess(int status, int bytesWritten) {
-            __HIDComm_WriteSuccessEvent e = new __HIDComm_WriteSuccessEvent(status, bytesWritten);
-            this.parent.RaiseOnWriteSuccess(parent, e);
+            this.parent.RaiseOnWriteSuccess(parent, new __HIDComm_WriteSuccessEvent(status, bytesWritten));
         }
         
         public virtual void WriteFailure(int status, int bytesWritten) {
-            __HIDComm_WriteFailureEvent e = new __HIDComm_WriteFailureEvent(status, bytesWritten);
-            this.parent.RaiseOnWriteFailure(parent, e);
+            this.parent.RaiseOnWriteFailure(parent, new __HIDComm_WriteFailureEvent(status, bytesWritten));
         }
         
         public virtual void Disconnected(int status) {
-            __HIDComm_DisconnectedEvent e = new __HIDComm_DisconnectedEvent(status);
-            this.parent.RaiseOnDisconnected(parent, e);
+            this.parent.RaiseOnDisconnected(parent, new __HIDComm_DisconnectedEvent(status));
         }
     }
     
@@ -315,8 +308,7 @@ namespace AxVBHIDComm {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("GetFeature", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            System.Array retVal = this.ocx.GetFeature(size);
-            return retVal;
+            return this.ocx.GetFeature(size);
         }
         
         /// <summary>
@@ -339,8 +331,7 @@ namespace AxVBHIDComm {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("SetFeature", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal = this.ocx.SetFeature(ref buffer, size);
-            return retVal;
+            return this.ocx.SetFeature(ref buffer, size);
         }
         
         public virtual void ShowAbout() {
@@ -361,16 +352,14 @@ namespace AxVBHIDComm {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("Browse", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            object retVal = this.ocx.Browse();
-            return retVal;
+            return this.ocx.Browse();
         }
         
         public virtual int Connect() {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("Connect", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.Connect();
-            return retVal;
+            return this.ocx.Connect();
         }
         
         /// <summary>
@@ -381,8 +370,7 @@ namespace AxVBHIDComm {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("ConnectToPath", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.ConnectToPath(ref path);
-            return retVal;
+            return this.ocx.ConnectToPath(ref path);
         }
         
         public virtual void Disconnect() {
@@ -400,64 +388,56 @@ namespace AxVBHIDComm {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_ReportID", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            byte retVal = this.ocx.ReportID;
-            return retVal;
+            return this.ocx.ReportID;
         }
         
         public virtual int get_MatchVID() {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_MatchVID", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.MatchVID;
-            return retVal;
+            return this.ocx.MatchVID;
         }
         
         public virtual int get_MatchPID() {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_MatchPID", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.MatchPID;
-            return retVal;
+            return this.ocx.MatchPID;
         }
         
         public virtual int get_MatchVersion() {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_MatchVersion", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.MatchVersion;
-            return retVal;
+            return this.ocx.MatchVersion;
         }
         
         public virtual short get_MatchMethod() {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_MatchMethod", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal = this.ocx.MatchMethod;
-            return retVal;
+            return this.ocx.MatchMethod;
         }
         
         public virtual string get_MatchManufacturer() {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_MatchManufacturer", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.MatchManufacturer;
-            return retVal;
+            return this.ocx.MatchManufacturer;
         }
         
         public virtual string get_MatchProduct() {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_MatchProduct", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.MatchProduct;
-            return retVal;
+            return this.ocx.MatchProduct;
         }
         
         public virtual string get_MatchSerial() {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_MatchSerial", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.MatchSerial;
-            return retVal;
+            return this.ocx.MatchSerial;
         }
         
         /// <summary>
@@ -468,8 +448,7 @@ namespace AxVBHIDComm {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("ReadFrom", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            System.Array retVal = this.ocx.ReadFrom(ref size);
-            return retVal;
+            return this.ocx.ReadFrom(ref size);
         }
         
         /// <summary>

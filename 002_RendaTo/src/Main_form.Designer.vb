@@ -13,7 +13,7 @@ Partial Class Main_form
         Dim ScaleCustomDivision3 As NationalInstruments.UI.ScaleCustomDivision = New NationalInstruments.UI.ScaleCustomDivision
         Dim ScaleCustomDivision4 As NationalInstruments.UI.ScaleCustomDivision = New NationalInstruments.UI.ScaleCustomDivision
         Dim ScaleRangeFill1 As NationalInstruments.UI.ScaleRangeFill = New NationalInstruments.UI.ScaleRangeFill
-        Dim ScaleRangeFill2 As NationalInstruments.UI.ScaleRangeFill
+        Dim ScaleRangeFill2 As NationalInstruments.UI.ScaleRangeFill = New NationalInstruments.UI.ScaleRangeFill
         Dim ScaleRangeFill3 As NationalInstruments.UI.ScaleRangeFill = New NationalInstruments.UI.ScaleRangeFill
         Dim ScaleRangeFill4 As NationalInstruments.UI.ScaleRangeFill = New NationalInstruments.UI.ScaleRangeFill
         Dim ScaleRangeFill5 As NationalInstruments.UI.ScaleRangeFill = New NationalInstruments.UI.ScaleRangeFill
@@ -22,7 +22,6 @@ Partial Class Main_form
         Dim ScaleRangeFill8 As NationalInstruments.UI.ScaleRangeFill = New NationalInstruments.UI.ScaleRangeFill
         Dim ScaleRangeFill9 As NationalInstruments.UI.ScaleRangeFill = New NationalInstruments.UI.ScaleRangeFill
         Dim ScaleRangeFill10 As NationalInstruments.UI.ScaleRangeFill = New NationalInstruments.UI.ScaleRangeFill
-        ScaleRangeFill2 = New NationalInstruments.UI.ScaleRangeFill
         Me.Tabcontrol1 = New System.Windows.Forms.TabControl
         Me.Status_tab = New System.Windows.Forms.TabPage
         Me.Basic_settings = New System.Windows.Forms.GroupBox

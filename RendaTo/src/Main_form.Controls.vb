@@ -214,7 +214,7 @@ Partial Public Class Main_form
             ' The sum is the number of external buttons fitted, from 0 to 2. The LED array for
             ' status group 2 gets 2, 3 or 4 entries to match. Any other sum leaves the array and
             ' labels unchanged.
-            Select Case CByte(Readbyte(5) + Readbyte(6))
+            Select Case Readbyte(5) + Readbyte(6)
                 Case 0
                     LED_Betriebsmeld_2_array = New Boolean(1) {}
                     Taster_aussen_1_lbl.Visible = False
